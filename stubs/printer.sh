@@ -3,7 +3,8 @@
 # as one (jobs land as PDF files in ~/PDF). Starts cupsd when it isn't running and makes a PDF
 # printer the default. Needs the Debian packages cups and printer-driver-cups-pdf.
 set -e
-pgrep -x cupsd >/dev/null || cupsd
-for i in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
-lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
+running() { lpstat -r 2>/dev/null | grep -q 'is running'; }
+running || cupsd
+for i in $(seq 50); do running && break; sleep 0.2; done
+lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpoptions -d PDF >/dev/null
