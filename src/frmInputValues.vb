@@ -141,7 +141,8 @@ Public Class frmInputValues
         ' Get the form's Graphics object.
         Dim GraphicsForm As Graphics = Me.CreateGraphics()
 
-        ' Create Graphics object for the memImage.
+        ' Create Graphics object for the memImage, freeing the image of an earlier print.
+        If memImage IsNot Nothing Then memImage.Dispose()
         memImage = New Bitmap(Me.Size.Width, Me.Size.Height, GraphicsForm)
         Dim memImageGraphics As Graphics = Graphics.FromImage(memImage)
 
@@ -156,9 +157,11 @@ Public Class frmInputValues
                      Me.ClientRectangle.Height, dcForm, 0, 0, _
                      SRCCOPY)
 
-        ' Release device contexts
+        ' Release device contexts and both Graphics objects
         GraphicsForm.ReleaseHdc(dcForm)
         memImageGraphics.ReleaseHdc(dcMemImage)
+        GraphicsForm.Dispose()
+        memImageGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -169,8 +172,8 @@ Public Class frmInputValues
         With e
             ' Get the Graphics object for the Document.Draw the Image 
             ' in memImage on the Graphics object.
-            .Graphics.DrawImage(memImage, New RectangleF(.MarginBounds.Top, _
-                   .MarginBounds.Left, Me.Width, Me.Height))
+            .Graphics.DrawImage(memImage, New RectangleF(.MarginBounds.Left, _
+                   .MarginBounds.Top, Me.Width, Me.Height))
 
             ' Because each page of the printout is an image 
             ' stored in memImage, PrintPage event  
@@ -205,6 +208,8 @@ Public Class frmInputValues
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)
+        Finally
+            objPrintDialog.Dispose()
         End Try
     End Sub
 

@@ -120,18 +120,27 @@ Public Class frmInputValuesTests
         Using frm = ShowForm()
             Application.DoEvents()
             Dim closed As New List(Of Form)
+            Dim image = GetType(frmInputValues).GetField("memImage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Using tmr = CloseDialogsSoon(frm, closed)
                 frm.MnuFilePrint.PerformClick()
+                Dim first = CType(image.GetValue(frm), Bitmap)
+                frm.MnuFilePrint.PerformClick()
+                ' The second print frees the first capture.
+                Assert.Throws(Of ArgumentException)(Function() first.Width)
             End Using
-            Assert.IsType(Of PrintPreviewDialog)(closed.Single())
-            ' Render the page that pdMain prints and look for the window's pixels on it.
+            Assert.Equal(2, closed.Count)
+            Assert.All(closed, Sub(f) Assert.True(TypeOf f Is PrintPreviewDialog AndAlso f.IsDisposed))
+            ' Render the page that pdMain prints, with a top margin of 5 inches and a left one of
+            ' 0.1, and look for the window's pixels on it: none above the top margin.
+            frm.pdMain.DefaultPageSettings.Margins = New Margins(10, 10, 500, 10)
             Dim preview As New PreviewPrintController()
             frm.pdMain.PrintController = preview
             frm.pdMain.Print()
             Dim page = CType(preview.GetPreviewPageInfo().Single().Image, Bitmap)
-            Dim inked = Enumerable.Range(0, page.Width \ 8).Count( _
-                Function(x) page.GetPixel(x * 8, page.Height \ 8).ToArgb() <> Color.White.ToArgb())
-            Assert.True(inked > page.Width \ 80, "the page holds no image of the window")
+            Dim inked = Function(y As Integer) Enumerable.Range(0, page.Width \ 8).Count( _
+                Function(x) page.GetPixel(x * 8, y).ToArgb() <> Color.White.ToArgb())
+            Assert.Equal(0, inked(page.Height \ 4))
+            Assert.True(inked(page.Height * 3 \ 4) > page.Width \ 80, "the page holds no image of the window")
         End Using
     End Sub
 End Class
