@@ -192,7 +192,7 @@ Public Class frmInputValues
         ' still on screen, not yet covered by the dialog.
         Try   ' Set the Document property to the PrintDocument for 
             ' which the PrintPage Event has been handled. To display the  
-            ' dialog, either this property or the PrintDococument  
+            ' dialog, either this property or the PrintDocument  
             ' property must be set.
             objPrintDialog.Document = pdMain
 
