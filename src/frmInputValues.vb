@@ -207,7 +207,7 @@ Public Class frmInputValues
                 pdMain.Print()
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         Finally
             objPrintDialog.Dispose()
         End Try
